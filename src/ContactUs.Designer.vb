@@ -1,0 +1,62 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class ContactUs
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.namelab = New System.Windows.Forms.Label()
+        Me.versionlab = New System.Windows.Forms.Label()
+        Me.SuspendLayout()
+        '
+        'namelab
+        '
+        Me.namelab.AutoSize = True
+        Me.namelab.Font = New System.Drawing.Font("Segoe UI", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.namelab.Location = New System.Drawing.Point(20, 20)
+        Me.namelab.Name = "namelab"
+        Me.namelab.Size = New System.Drawing.Size(0, 25)
+        Me.namelab.TabIndex = 0
+        '
+        'versionlab
+        '
+        Me.versionlab.AutoSize = True
+        Me.versionlab.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.versionlab.Location = New System.Drawing.Point(22, 60)
+        Me.versionlab.Name = "versionlab"
+        Me.versionlab.Size = New System.Drawing.Size(0, 17)
+        Me.versionlab.TabIndex = 1
+        '
+        'ContactUs
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.ClientSize = New System.Drawing.Size(260, 100)
+        Me.Controls.Add(Me.versionlab)
+        Me.Controls.Add(Me.namelab)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
+        Me.Name = "ContactUs"
+        Me.Text = "About"
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents namelab As System.Windows.Forms.Label
+    Friend WithEvents versionlab As System.Windows.Forms.Label
+
+End Class

@@ -1,0 +1,15 @@
+Public Class Form1
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        version.Text = Application.ProductVersion
+        ' The three borderless forms are the pages of this window.
+        hostpage(numsys, numpage)
+        hostpage(Solform, solpage)
+        hostpage(credit, creditpage)
+    End Sub
+
+    Private Sub hostpage(ByVal page As Form, ByVal tab As TabPage)
+        page.TopLevel = False
+        tab.Controls.Add(page)
+        page.Show()
+    End Sub
+End Class

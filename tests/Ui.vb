@@ -1,0 +1,44 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Drives the program's own forms as a user would: the main window and the pages it hosts.
+''' </summary>
+Module Ui
+    Function Pages() As Global.LandaTor.My.MyProject.MyForms
+        Pages = Global.LandaTor.My.MyProject.Forms
+        Pages.Form1.Show()
+        Application.DoEvents()
+    End Function
+
+    ''' <summary>
+    ''' The program's Application.ProductVersion; the test host's differs.
+    ''' </summary>
+    Friend ReadOnly ProductVersion As String = GetType(Global.LandaTor.Form1).Assembly.GetCustomAttribute(Of AssemblyInformationalVersionAttribute)().InformationalVersion
+
+    Sub Click(ByVal target As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>
+    ''' Runs action and returns the text of the message box that it opened, after closing that box;
+    ''' Nothing when no box opened.
+    ''' </summary>
+    Function BoxText(ByVal action As Action) As String
+        Dim text As String = Nothing
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick,
+            Sub()
+                For Each box As Form In Application.OpenForms
+                    If box.GetType().Name = "MessageBoxForm" Then
+                        text = CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
+                        box.Close()
+                        Exit For
+                    End If
+                Next
+            End Sub
+        timer.Start()
+        action()
+        timer.Dispose()
+        Return text
+    End Function
+End Module
