@@ -18,7 +18,7 @@ Public Class credit
             MsgBox("Sorry! Your internet connection is unavailable. Please connect to the internet before checking for updates.", MsgBoxStyle.Critical, "LandaTor Updater")
         Else
             Try
-                Dim oRequest As HttpWebRequest = CType(WebRequest.Create("https://updates.example/numsys_updater.txt"), HttpWebRequest)
+                Dim oRequest As HttpWebRequest = CType(WebRequest.Create(My.Settings.update_url), HttpWebRequest)
                 Dim oResponse As HttpWebResponse = CType(oRequest.GetResponse(), HttpWebResponse)
                 Dim getStream = oResponse.GetResponseStream()
                 Dim stream As New IO.StreamReader(getStream)

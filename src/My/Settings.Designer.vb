@@ -62,6 +62,15 @@ Namespace My
                 Me("startup") = value
             End Set
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://updates.example/numsys_updater.txt")>  _
+        Public ReadOnly Property update_url() As String
+            Get
+                Return CType(Me("update_url"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
