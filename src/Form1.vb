@@ -5,6 +5,12 @@ Public Class Form1
         hostpage(numsys, numpage)
         hostpage(Solform, solpage)
         hostpage(credit, creditpage)
+        ' Setting Checked from code saves nothing: credit's handlers run on a click only.
+        credit.updatecheck.Checked = My.Settings.auto_update
+        credit.run_startupcheck.Checked = My.Settings.startup
+        If My.Settings.auto_update = "True" Then
+            credit.CheckForUpdates()
+        End If
     End Sub
 
     Private Sub hostpage(ByVal page As Form, ByVal tab As TabPage)

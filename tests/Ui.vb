@@ -4,6 +4,13 @@
 ''' Drives the program's own forms as a user would: the main window and the pages it hosts.
 ''' </summary>
 Module Ui
+    ''' <summary>
+    ''' Form1's load checks for updates when auto_update is on; the tests that want it turn it on.
+    ''' </summary>
+    Sub New()
+        Global.LandaTor.My.MySettings.Default.auto_update = "False"
+    End Sub
+
     Function Pages() As Global.LandaTor.My.MyProject.MyForms
         Pages = Global.LandaTor.My.MyProject.Forms
         Pages.Form1.Show()
