@@ -1,6 +1,7 @@
 Public Class PageTests
     <Fact>
     Sub Form1_hosts_the_three_pages_and_shows_the_version()
+        Global.LandaTor.My.MyProject.Forms.Form1 = Nothing
         Dim forms = Pages()
         Dim hosted As Form() = {forms.numsys, forms.Solform, forms.credit}
         For index = 0 To 2
