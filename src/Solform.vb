@@ -11,7 +11,7 @@ Public Class Solform
     ''' middle carries the decimal result of a *todec step into the following decto* step. It also
     ''' holds the last answer that copcon copies, so every branch of cal must set it.
     ''' </summary>
-    Dim middle As String
+    Dim middle As String = ""
     ''' <summary>
     ''' dec keeps the starting value because the loop uses up result.
     ''' </summary>
@@ -25,9 +25,11 @@ Public Class Solform
         Dim Result As Long
         Dim StrLen As Short
         StrLen = Len(Binary)
+        ' Only the digits 0 and 1 are binary; any other character is an error.
+        If Binary Like "*[!01]*" Then Throw New FormatException()
         For BitCount = 1 To StrLen
             ' BitCount 1 is the rightmost digit, with weight 2^0. Example: "101" = 1*1 + 0*2 + 1*4
-            ' = 5. A non-digit character makes CDbl throw, and cal catches it.
+            ' = 5.
             Result = Result + (CDbl(Mid(Binary, Len(Binary) - BitCount + 1, 1)) * 2 ^ (BitCount - 1))
         Next BitCount
         BinToDec1 = Result
@@ -39,6 +41,7 @@ Public Class Solform
         Dim Result As Long
         Dim StrLen As Short
         StrLen = Len(Octal)
+        If Octal Like "*[!0-7]*" Then Throw New FormatException()
         For BitCount = 1 To StrLen
             ' Same right-to-left weighting in base 8. Example: "17" = 7*1 + 1*8 = 15.
             Result = Result + (CDbl(Mid(Octal, Len(Octal) - BitCount + 1, 1)) * 8 ^ (BitCount - 1))
@@ -273,8 +276,8 @@ Public Class Solform
     End Sub
 
     Public Sub cal()
-        ' Any parse or overflow error ends the working here with no message. Lines added before
-        ' the error stay in solbox.
+        ' Any parse or overflow error ends the working here. The lines added before the error and
+        ' the last answer are dropped, so the message below is shown and nothing stale is copied.
         Try
             ' The input is uppercased once, before any branch, so hextodec's letter match works.
             numbox.Text = numbox.Text.ToUpper
@@ -401,13 +404,14 @@ Public Class Solform
             End If
 
         Catch ex As Exception
+            middle = ""
+            solbox.Items.Clear()
         End Try
 
         Try
             ' Selecting the last item scrolls the list to its end. The trailing blank line is then
             ' removed and added again. RemoveAt throws only when solbox is empty, so the message
-            ' appears only when no line was produced. For example, CInt rejects decimal input in
-            ' dectobin before any header is added.
+            ' appears only when no line was produced, which is the case after any error above.
             solbox.SelectedIndex = solbox.Items.Count - 1
             solbox.Items.RemoveAt(solbox.Items.Count - 1)
             solbox.Items.Add("")

@@ -12,7 +12,7 @@ Public Class credit
     End Sub
 
     Sub CheckForUpdates()
-        ' Offline, no request is made; online, any failure in the request or read ends without a
+        ' Offline, no request is made; online, any failure in the request or read ends with a
         ' message.
         If My.Computer.Network.IsAvailable = False Then
             MsgBox("Sorry! Your internet connection is unavailable. Please connect to the internet before checking for updates.", MsgBoxStyle.Critical, "LandaTor Updater")
@@ -28,7 +28,7 @@ Public Class credit
 
                 ' The fetched text is shown as the version before any comparison.
                 Form1.version.Text = reader
-                If reader > currversion Then
+                If New Version(reader) > New Version(currversion) Then
                     Dim updatenow = MsgBox("The newest version of Numsys is already available. Do you want to update now?", 4, "LandaTor Updater")
                     If updatenow = vbYes Then
                         Process.Start("http://downloads.example/p/numsys.html")
@@ -37,7 +37,7 @@ Public Class credit
                     MsgBox("You already use the latest version of Numsys now, thank you for keeping up-to-date!", 64, "LandaTor Updater")
                 End If
             Catch ex As Exception
-
+                MsgBox("Sorry! The update check failed. Please try again later.", MsgBoxStyle.Critical, "LandaTor Updater")
             End Try
         End If
     End Sub
@@ -53,7 +53,7 @@ Public Class credit
             ' fails.
             My.Settings.startup = "True"
             Try
-                My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True).SetValue(Application.ProductName, Application.ExecutablePath)
+                My.Computer.Registry.CurrentUser.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True).SetValue(Application.ProductName, Application.ExecutablePath)
             Catch ex As Exception
 
             End Try
@@ -63,7 +63,7 @@ Public Class credit
             Try
                 ' Must use the same value name as the write above, Application.ProductName, or the
                 ' Run entry stays.
-                My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True).DeleteValue(Application.ProductName)
+                My.Computer.Registry.CurrentUser.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True).DeleteValue(Application.ProductName)
             Catch ex As Exception
 
             End Try

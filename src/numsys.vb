@@ -2,7 +2,7 @@ Public Class numsys
     ''' <summary> 
     ''' this fonction converts binary value in the decimal value 
     ''' </summary>
-    Public Function BinToDec(ByRef Binary As String) As Integer
+    Public Function BinToDec(ByRef Binary As String) As Long
 
         Dim Lng_Len As Short, _
         Lng_Res As Long
@@ -10,6 +10,8 @@ Public Class numsys
         ' Get and initialize variables
         Lng_Len = Len(Binary)
         BitCount = 1
+        ' Only the digits 0 and 1 are binary; any other character is an error.
+        If Binary Like "*[!01]*" Then Throw New FormatException()
 
         ' On an empty string the loop does not run and the result is 0.
         Do Until BitCount > Lng_Len
@@ -19,7 +21,7 @@ Public Class numsys
         Loop
 
         ' Return the value
-        BinToDec = CInt(Lng_Res)
+        BinToDec = Lng_Res
 
     End Function
     ''' <summary>
@@ -30,7 +32,7 @@ Public Class numsys
     ''' Shared by BinToDec and OctToDec, so each of them resets it to 1 before its loop.
     ''' </summary>
     Dim BitCount As Short
-    Public Function OctToDec(ByRef Octal As String) As Integer
+    Public Function OctToDec(ByRef Octal As String) As Long
 
         Dim Lng_Len As Short, _
         Lng_Res As Long
@@ -38,6 +40,7 @@ Public Class numsys
         ' Get and initialize variables
         Lng_Len = Len(Octal)
         BitCount = 1
+        If Octal Like "*[!0-7]*" Then Throw New FormatException()
 
         Do Until BitCount > Lng_Len
             ' Update the value
@@ -46,7 +49,7 @@ Public Class numsys
         Loop
 
         ' Return the value
-        OctToDec = CInt(Lng_Res)
+        OctToDec = Lng_Res
 
     End Function
     ''' <summary>

@@ -35,13 +35,13 @@ Public Class CreditTests
     Sub CheckForUpdates_offers_only_a_newer_version()
         Assert.Equal(NewerBox, CheckServing("9.9.9"))
         Assert.Equal("9.9.9", Pages().Form1.version.Text)
-        Assert.Equal("You already use the latest version of Numsys now, thank you for keeping up-to-date!", CheckServing(ProductVersion))
-        Assert.Equal(ProductVersion, Pages().Form1.version.Text)
+        Assert.Equal("You already use the latest version of Numsys now, thank you for keeping up-to-date!", CheckServing(ProductVersion & vbLf))
+        Assert.Equal(ProductVersion & vbLf, Pages().Form1.version.Text)
     End Sub
 
     <Fact>
     Sub Run_at_startup_saves_the_setting_and_the_Run_value()
-        Dim run = Microsoft.Win32.Registry.LocalMachine.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run")
+        Dim run = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run")
         Dim page = Pages().credit
         page.run_startupcheck.Checked = False
         Click(page.run_startupcheck)

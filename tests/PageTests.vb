@@ -28,6 +28,8 @@ Public Class PageTests
         Assert.Equal("11111", Convert("Hexadecimal", "Binary", "1f"))
         Assert.Equal("15", Convert("Octal", "Decimal", "17"))
         Assert.Equal("9", Convert("Octal", "Octal", "9"))
+        Assert.Null(BoxText(Sub() Convert("Binary", "Decimal", "1" & New String("0"c, 32))))
+        Assert.Equal("4294967296", Pages().numsys.equal1.Text)
     End Sub
 
     <Fact>
@@ -70,6 +72,8 @@ Public Class PageTests
 
     <Fact>
     Sub Solform_copies_the_answer_and_the_solution()
+        Global.LandaTor.My.MyProject.Forms.Form1 = Nothing
+        Assert.Equal("Copied to Clipboard", BoxText(AddressOf Pages().Solform.copcon.PerformClick))
         Dim page = Working("Decimal (10)", "Hexadecimal (16)", "255")
         Assert.Equal("Copied to Clipboard", BoxText(AddressOf page.copcon.PerformClick))
         Assert.Equal("FF", Clipboard.GetText())

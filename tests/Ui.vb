@@ -32,20 +32,20 @@ Module Ui
     ''' </summary>
     Function BoxText(ByVal action As Action) As String
         Dim text As String = Nothing
-        Dim timer As New Timer With {.Interval = 50}
-        AddHandler timer.Tick,
-            Sub()
-                For Each box As Form In Application.OpenForms
-                    If box.GetType().Name = "MessageBoxForm" Then
-                        text = CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
-                        box.Close()
-                        Exit For
-                    End If
-                Next
-            End Sub
-        timer.Start()
-        action()
-        timer.Dispose()
+        Using timer As New Timer With {.Interval = 50}
+            AddHandler timer.Tick,
+                Sub()
+                    For Each box As Form In Application.OpenForms
+                        If box.GetType().Name = "MessageBoxForm" Then
+                            text = CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
+                            box.Close()
+                            Exit For
+                        End If
+                    Next
+                End Sub
+            timer.Start()
+            action()
+        End Using
         Return text
     End Function
 End Module
