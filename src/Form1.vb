@@ -5,6 +5,10 @@ Public Class Form1
         hostpage(numsys, numpage)
         hostpage(Solform, solpage)
         hostpage(credit, creditpage)
+        ' Mono saves a setting that still holds its built-in default as an empty value, which the
+        ' next start can't read; a setting given its own value is saved as it is.
+        My.Settings.auto_update = My.Settings.auto_update
+        My.Settings.startup = My.Settings.startup
         ' Setting Checked from code saves nothing: credit's handlers run on a click only.
         credit.updatecheck.Checked = My.Settings.auto_update
         credit.run_startupcheck.Checked = My.Settings.startup

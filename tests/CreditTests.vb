@@ -80,6 +80,16 @@ Public Class CreditTests
 
     <Fact>
     Sub Form1_load_shows_the_saved_settings_and_checks_for_updates_when_asked()
+        ' A first start: no saved settings, so both hold their built-in defaults until a save.
+        For Each saved In IO.Directory.GetFiles(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "user.config", IO.SearchOption.AllDirectories)
+            If saved.Contains("LandaTor.Tests") Then IO.File.Delete(saved)
+        Next
+        Settings.Reload()
+        Global.LandaTor.My.MyProject.Forms.Form1 = Nothing
+        Assert.Equal(NewerBox, BoxServing("9.9.9", Sub() Pages()))
+        Settings.Save()
+        Settings.Reload()
+        Assert.Equal({"True", "False"}, {Settings.auto_update, Settings.startup})
         Assert.Null(Restart("False", "True"))
         Assert.False(Pages().credit.updatecheck.Checked)
         Assert.True(Pages().credit.run_startupcheck.Checked)
