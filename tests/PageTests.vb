@@ -1,7 +1,7 @@
 Public Class PageTests
     <Fact>
     Sub Form1_hosts_the_three_pages_and_shows_the_version()
-        Global.LandaTor.My.MyProject.Forms.Form1 = Nothing
+        NewStart()
         Dim forms = Pages()
         Dim hosted As Form() = {forms.numsys, forms.Solform, forms.credit}
         For index = 0 To 2
@@ -72,7 +72,7 @@ Public Class PageTests
 
     <Fact>
     Sub Solform_copies_the_answer_and_the_solution()
-        Global.LandaTor.My.MyProject.Forms.Form1 = Nothing
+        NewStart()
         Assert.Equal("Copied to Clipboard", BoxText(AddressOf Pages().Solform.copcon.PerformClick))
         Dim page = Working("Decimal (10)", "Hexadecimal (16)", "255")
         Assert.Equal("Copied to Clipboard", BoxText(AddressOf page.copcon.PerformClick))

@@ -11,6 +11,14 @@ Module Ui
         Global.LandaTor.My.MySettings.Default.auto_update = "False"
     End Sub
 
+    ''' <summary>
+    ''' Lets the next Pages() open a new main window, as a new start would, with no update check.
+    ''' </summary>
+    Sub NewStart()
+        Global.LandaTor.My.MySettings.Default.auto_update = "False"
+        Global.LandaTor.My.MyProject.Forms.Form1 = Nothing
+    End Sub
+
     Function Pages() As Global.LandaTor.My.MyProject.MyForms
         Pages = Global.LandaTor.My.MyProject.Forms
         Pages.Form1.Show()
