@@ -22,19 +22,19 @@ Public Class credit
                 Dim oResponse As HttpWebResponse = CType(oRequest.GetResponse(), HttpWebResponse)
                 Dim getStream = oResponse.GetResponseStream()
                 Dim stream As New IO.StreamReader(getStream)
-                Dim reader As String = stream.ReadToEnd()
+                Dim latestversion As String = stream.ReadToEnd()
                 Dim currversion As String = Application.ProductVersion
                 stream.Close()
 
                 ' The fetched text is shown as the version before any comparison.
-                Form1.version.Text = reader
-                If New Version(reader) > New Version(currversion) Then
-                    Dim updatenow = MsgBox("The newest version of Numsys is already available. Do you want to update now?", 4, "LandaTor Updater")
+                Form1.version.Text = latestversion
+                If New Version(latestversion) > New Version(currversion) Then
+                    Dim updatenow = MsgBox("The newest version of Numsys is already available. Do you want to update now?", MsgBoxStyle.YesNo, "LandaTor Updater")
                     If updatenow = vbYes Then
                         Process.Start("http://downloads.example/p/numsys.html")
                     End If
                 Else
-                    MsgBox("You already use the latest version of Numsys now, thank you for keeping up-to-date!", 64, "LandaTor Updater")
+                    MsgBox("You already use the latest version of Numsys now, thank you for keeping up-to-date!", MsgBoxStyle.Information, "LandaTor Updater")
                 End If
             Catch ex As Exception
                 MsgBox("Sorry! The update check failed. Please try again later.", MsgBoxStyle.Critical, "LandaTor Updater")
@@ -48,7 +48,7 @@ Public Class credit
     ''' </summary>
     Private Sub run_startupcheck_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles run_startupcheck.Click
 
-        If run_startupcheck.Checked = "True" Then
+        If run_startupcheck.Checked Then
             ' The setting is stored before the registry write, so it is still saved if that write
             ' fails.
             My.Settings.startup = "True"
@@ -74,7 +74,7 @@ Public Class credit
     End Sub
 
     Private Sub updatecheck_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles updatecheck.Click
-        If updatecheck.Checked = "True" Then
+        If updatecheck.Checked Then
             My.Settings.auto_update = "True"
         Else
             My.Settings.auto_update = "False"
