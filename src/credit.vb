@@ -46,7 +46,7 @@ Public Class credit
     ''' Handles Click, not CheckedChanged, so this runs only on a user click; setting Checked from
     ''' code saves nothing.
     ''' </summary>
-    Private Sub run_startupcheck_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles run_startupcheck.Click
+    Private Sub run_startupcheck_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles run_startupcheck.Click
 
         If run_startupcheck.Checked Then
             ' The setting is stored before the registry write, so it is still saved if that write
@@ -73,7 +73,7 @@ Public Class credit
         My.Settings.Save()
     End Sub
 
-    Private Sub updatecheck_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles updatecheck.Click
+    Private Sub updatecheck_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles updatecheck.Click
         If updatecheck.Checked Then
             My.Settings.auto_update = "True"
         Else
