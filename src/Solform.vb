@@ -471,10 +471,9 @@ Public Class Solform
     End Sub
 
     Private Sub copsol_con_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles copsol_con.Click
-        ' This local TextBox named cal hides the cal method within this sub.
-        Dim cal As New TextBox
-        Dim label As Integer
-        cal.Multiline = True
+        Dim copt As New TextBox
+        Dim index As Integer
+        copt.Multiline = True
         Try
             ' The old file is deleted so that AppendText starts empty. An error from a missing
             ' file is ignored.
@@ -486,17 +485,17 @@ Public Class Solform
         Try
             Dim sw As IO.StreamWriter
             sw = System.IO.File.AppendText(My.Computer.FileSystem.SpecialDirectories.Temp & "list.txt")
-            For label = 0 To solbox.Items.Count - 1
+            For index = 0 To solbox.Items.Count - 1
                 ' Each list line becomes one line of the copied text.
-                sw.WriteLine(solbox.Items(label))
+                sw.WriteLine(solbox.Items(index))
             Next
             sw.Close()
             Dim sr As IO.StreamReader
             sr = System.IO.File.OpenText(My.Computer.FileSystem.SpecialDirectories.Temp & "list.txt")
-            cal.Text = sr.ReadToEnd
+            copt.Text = sr.ReadToEnd
             sr.Close()
-            cal.SelectAll()
-            cal.Copy()
+            copt.SelectAll()
+            copt.Copy()
             MsgBox("Copied to Clipboard", MsgBoxStyle.Information + vbOKOnly, "Message")
         Catch ex As Exception
 
