@@ -16,7 +16,7 @@ Public Class Solform
     ''' dec keeps the starting value because the loop uses up result.
     ''' </summary>
     Dim dec As Integer
-    Dim retire As String
+    Dim hexdigit As String
 
 
 
@@ -242,21 +242,21 @@ Public Class Solform
             fraction = Val(result) Mod 16
             ' Remainders 10-15 are shown as the letters A-F in the working.
             If fraction = "10" Then
-                retire = "A"
+                hexdigit = "A"
             ElseIf fraction = "11" Then
-                retire = "B"
+                hexdigit = "B"
             ElseIf fraction = "12" Then
-                retire = "C"
+                hexdigit = "C"
             ElseIf fraction = "13" Then
-                retire = "D"
+                hexdigit = "D"
             ElseIf fraction = "14" Then
-                retire = "E"
+                hexdigit = "E"
             ElseIf fraction = "15" Then
-                retire = "F"
+                hexdigit = "F"
             Else
-                retire = fraction
+                hexdigit = fraction
             End If
-            solbox.Items.Add("(" & result & " / 16)" & " >> " & "    fraction = " & retire)
+            solbox.Items.Add("(" & result & " / 16)" & " >> " & "    fraction = " & hexdigit)
 
 
             If fraction = 0 Then
