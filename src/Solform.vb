@@ -50,7 +50,7 @@ Public Class Solform
     End Function
     '/////////////////////////////// OCTAL -> DECIMAL ///////////////////////////////
 
-    Sub bintodec(ByVal count As String)
+    Sub bintodec(ByVal number As String)
 
         Dim result As Integer
         Dim fraction As Integer
@@ -60,29 +60,29 @@ Public Class Solform
 
         solbox.Items.Add("")
 
-        For result = 0 To count.Length - 1
+        For result = 0 To number.Length - 1
             ' The exponent counts down from the leftmost digit. For "101", position 0 gets
             ' exponent 2.
-            fraction = count.Length - 1 - result
-            solbox.Items.Add("( " & count(result) & " x (2^" & fraction & ") ) " & "=" & " " & Val(count(result)) * 2 ^ Val(fraction))
+            fraction = number.Length - 1 - result
+            solbox.Items.Add("( " & number(result) & " x (2^" & fraction & ") ) " & "=" & " " & Val(number(result)) * 2 ^ Val(fraction))
             ' The first term starts the sum without a leading " + ".
             If bar = "" Then
-                bar = Val(count(result)) * 2 ^ Val(fraction)
+                bar = Val(number(result)) * 2 ^ Val(fraction)
             Else
-                bar = bar & " + " & Val(count(result)) * 2 ^ Val(fraction)
+                bar = bar & " + " & Val(number(result)) * 2 ^ Val(fraction)
             End If
 
         Next result
         solbox.Items.Add("")
-        solbox.Items.Add(bar & " = " & BinToDec1(count))
+        solbox.Items.Add(bar & " = " & BinToDec1(number))
         solbox.Items.Add("-----------------------------------------")
         solbox.Items.Add("")
-        middle = BinToDec1(count)
+        middle = BinToDec1(number)
 
 
     End Sub
 
-    Sub octtodec(ByVal count As String)
+    Sub octtodec(ByVal number As String)
 
         Dim result As Integer
         Dim fraction As Integer
@@ -92,27 +92,27 @@ Public Class Solform
 
         solbox.Items.Add("")
 
-        For result = 0 To count.Length - 1
-            fraction = count.Length - 1 - result
-            solbox.Items.Add("( " & count(result) & " x (8^" & fraction & ") ) " & "=" & " " & Val(count(result)) * 8 ^ Val(fraction))
+        For result = 0 To number.Length - 1
+            fraction = number.Length - 1 - result
+            solbox.Items.Add("( " & number(result) & " x (8^" & fraction & ") ) " & "=" & " " & Val(number(result)) * 8 ^ Val(fraction))
             If bar = "" Then
-                bar = Val(count(result)) * 8 ^ Val(fraction)
+                bar = Val(number(result)) * 8 ^ Val(fraction)
             Else
-                bar = bar & " + " & Val(count(result)) * 8 ^ Val(fraction)
+                bar = bar & " + " & Val(number(result)) * 8 ^ Val(fraction)
             End If
 
         Next result
         solbox.Items.Add("")
-        solbox.Items.Add(bar & " = " & OctToDec1(count))
+        solbox.Items.Add(bar & " = " & OctToDec1(number))
         solbox.Items.Add("-----------------------------------------")
         solbox.Items.Add("")
-        middle = OctToDec1(count)
+        middle = OctToDec1(number)
 
 
     End Sub
 
     '/////////////////////////////// HEXADECIMAL -> DECIMAL ///////////////////////////////
-    Sub hextodec(ByVal count As String)
+    Sub hextodec(ByVal number As String)
 
         Dim result As Integer
         Dim fraction As Integer
@@ -127,8 +127,8 @@ Public Class Solform
 
         ' Letters A-F are mapped to 10-15 so Val can weight them. Only uppercase letters match,
         ' and cal uppercases numbox first.
-        For result = 0 To count.Length - 1
-            tem = count(result)
+        For result = 0 To number.Length - 1
+            tem = number(result)
             Select Case tem
                 Case "A"
                     newresult = "10"
@@ -145,7 +145,7 @@ Public Class Solform
                 Case Else
                     newresult = tem
             End Select
-            fraction = count.Length - 1 - result
+            fraction = number.Length - 1 - result
             solbox.Items.Add("( " & newresult & " x (16^" & fraction & ") ) " & "=" & " " & Val(newresult) * 16 ^ Val(fraction))
 
             If bar = "" Then
@@ -157,20 +157,20 @@ Public Class Solform
         Next result
         solbox.Items.Add("")
         ' The "&H" prefix lets CLng parse the text as hex. Example: "1F" gives 31.
-        solbox.Items.Add(bar & " = " & CLng("&H" & count))
+        solbox.Items.Add(bar & " = " & CLng("&H" & number))
         solbox.Items.Add("-----------------------------------------")
         solbox.Items.Add("")
-        middle = CLng("&H" & count)
+        middle = CLng("&H" & number)
 
     End Sub
 
-    Sub dectobin(ByVal count As String)
+    Sub dectobin(ByVal number As String)
         Dim result As Integer
         Dim fraction As Integer
         ' CInt throws on text that is not a number or does not fit an Integer. The exception ends
         ' the working inside cal's Try.
-        result = CInt(count)
-        dec = CInt(count)
+        result = CInt(number)
+        dec = CInt(number)
         solbox.Items.Add("Base10" & "  to  " & "Base2" & " >>>")
 
         solbox.Items.Add("")
@@ -201,11 +201,11 @@ Public Class Solform
 
     End Sub
 
-    Sub dectooct(ByVal count As String)
+    Sub dectooct(ByVal number As String)
         Dim result As Integer
         Dim fraction As Integer
-        result = CInt(count)
-        dec = CInt(count)
+        result = CInt(number)
+        dec = CInt(number)
         solbox.Items.Add("Base10" & "  to  " & "Base8" & " >>>")
 
         solbox.Items.Add("")
@@ -229,11 +229,11 @@ Public Class Solform
 
     End Sub
 
-    Sub dectohex(ByVal count As String)
+    Sub dectohex(ByVal number As String)
         Dim result As Integer
         Dim fraction As Integer
-        result = CInt(count)
-        dec = CInt(count)
+        result = CInt(number)
+        dec = CInt(number)
         solbox.Items.Add("Base10" & "  to  " & "Base16" & " >>>")
 
         solbox.Items.Add("")
