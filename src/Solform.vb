@@ -52,29 +52,29 @@ Public Class Solform
 
     Sub bintodec(ByVal number As String)
 
-        Dim result As Integer
-        Dim fraction As Integer
-        Dim bar As String
-        bar = ""
+        Dim position As Integer
+        Dim power As Integer
+        Dim sum As String
+        sum = ""
         solbox.Items.Add("Base2" & "  to  " & "Base10" & " >>>")
 
         solbox.Items.Add("")
 
-        For result = 0 To number.Length - 1
+        For position = 0 To number.Length - 1
             ' The exponent counts down from the leftmost digit. For "101", position 0 gets
             ' exponent 2.
-            fraction = number.Length - 1 - result
-            solbox.Items.Add("( " & number(result) & " x (2^" & fraction & ") ) " & "=" & " " & Val(number(result)) * 2 ^ Val(fraction))
+            power = number.Length - 1 - position
+            solbox.Items.Add("( " & number(position) & " x (2^" & power & ") ) " & "=" & " " & Val(number(position)) * 2 ^ Val(power))
             ' The first term starts the sum without a leading " + ".
-            If bar = "" Then
-                bar = Val(number(result)) * 2 ^ Val(fraction)
+            If sum = "" Then
+                sum = Val(number(position)) * 2 ^ Val(power)
             Else
-                bar = bar & " + " & Val(number(result)) * 2 ^ Val(fraction)
+                sum = sum & " + " & Val(number(position)) * 2 ^ Val(power)
             End If
 
-        Next result
+        Next position
         solbox.Items.Add("")
-        solbox.Items.Add(bar & " = " & BinToDec1(number))
+        solbox.Items.Add(sum & " = " & BinToDec1(number))
         solbox.Items.Add("-----------------------------------------")
         solbox.Items.Add("")
         middle = BinToDec1(number)
@@ -84,26 +84,26 @@ Public Class Solform
 
     Sub octtodec(ByVal number As String)
 
-        Dim result As Integer
-        Dim fraction As Integer
-        Dim bar As String
-        bar = ""
+        Dim position As Integer
+        Dim power As Integer
+        Dim sum As String
+        sum = ""
         solbox.Items.Add("Base8" & "  to  " & "Base10" & " >>>")
 
         solbox.Items.Add("")
 
-        For result = 0 To number.Length - 1
-            fraction = number.Length - 1 - result
-            solbox.Items.Add("( " & number(result) & " x (8^" & fraction & ") ) " & "=" & " " & Val(number(result)) * 8 ^ Val(fraction))
-            If bar = "" Then
-                bar = Val(number(result)) * 8 ^ Val(fraction)
+        For position = 0 To number.Length - 1
+            power = number.Length - 1 - position
+            solbox.Items.Add("( " & number(position) & " x (8^" & power & ") ) " & "=" & " " & Val(number(position)) * 8 ^ Val(power))
+            If sum = "" Then
+                sum = Val(number(position)) * 8 ^ Val(power)
             Else
-                bar = bar & " + " & Val(number(result)) * 8 ^ Val(fraction)
+                sum = sum & " + " & Val(number(position)) * 8 ^ Val(power)
             End If
 
-        Next result
+        Next position
         solbox.Items.Add("")
-        solbox.Items.Add(bar & " = " & OctToDec1(number))
+        solbox.Items.Add(sum & " = " & OctToDec1(number))
         solbox.Items.Add("-----------------------------------------")
         solbox.Items.Add("")
         middle = OctToDec1(number)
@@ -114,50 +114,50 @@ Public Class Solform
     '/////////////////////////////// HEXADECIMAL -> DECIMAL ///////////////////////////////
     Sub hextodec(ByVal number As String)
 
-        Dim result As Integer
-        Dim fraction As Integer
-        Dim newresult As String
-        Dim tem As String
+        Dim position As Integer
+        Dim power As Integer
+        Dim digitvalue As String
+        Dim digit As String
 
-        Dim bar As String
-        bar = ""
+        Dim sum As String
+        sum = ""
         solbox.Items.Add("Base16" & "  to  " & "Base10" & " >>>")
 
         solbox.Items.Add("")
 
         ' Letters A-F are mapped to 10-15 so Val can weight them. Only uppercase letters match,
         ' and cal uppercases numbox first.
-        For result = 0 To number.Length - 1
-            tem = number(result)
-            Select Case tem
+        For position = 0 To number.Length - 1
+            digit = number(position)
+            Select Case digit
                 Case "A"
-                    newresult = "10"
+                    digitvalue = "10"
                 Case "B"
-                    newresult = "11"
+                    digitvalue = "11"
                 Case "C"
-                    newresult = "12"
+                    digitvalue = "12"
                 Case "D"
-                    newresult = "13"
+                    digitvalue = "13"
                 Case "E"
-                    newresult = "14"
+                    digitvalue = "14"
                 Case "F"
-                    newresult = "15"
+                    digitvalue = "15"
                 Case Else
-                    newresult = tem
+                    digitvalue = digit
             End Select
-            fraction = number.Length - 1 - result
-            solbox.Items.Add("( " & newresult & " x (16^" & fraction & ") ) " & "=" & " " & Val(newresult) * 16 ^ Val(fraction))
+            power = number.Length - 1 - position
+            solbox.Items.Add("( " & digitvalue & " x (16^" & power & ") ) " & "=" & " " & Val(digitvalue) * 16 ^ Val(power))
 
-            If bar = "" Then
-                bar = Val(newresult) * 16 ^ Val(fraction)
+            If sum = "" Then
+                sum = Val(digitvalue) * 16 ^ Val(power)
             Else
-                bar = bar & " + " & Val(newresult) * 16 ^ Val(fraction)
+                sum = sum & " + " & Val(digitvalue) * 16 ^ Val(power)
             End If
 
-        Next result
+        Next position
         solbox.Items.Add("")
         ' The "&H" prefix lets CLng parse the text as hex. Example: "1F" gives 31.
-        solbox.Items.Add(bar & " = " & CLng("&H" & number))
+        solbox.Items.Add(sum & " = " & CLng("&H" & number))
         solbox.Items.Add("-----------------------------------------")
         solbox.Items.Add("")
         middle = CLng("&H" & number)
