@@ -64,12 +64,12 @@ Public Class Solform
             ' The exponent counts down from the leftmost digit. For "101", position 0 gets
             ' exponent 2.
             power = number.Length - 1 - position
-            solbox.Items.Add("( " & number(position) & " x (2^" & power & ") ) " & "=" & " " & Val(number(position)) * 2 ^ Val(power))
+            solbox.Items.Add("( " & number(position) & " x (2^" & power & ") ) " & "=" & " " & Val(number(position)) * 2 ^ power)
             ' The first term starts the sum without a leading " + ".
             If sum = "" Then
-                sum = Val(number(position)) * 2 ^ Val(power)
+                sum = Val(number(position)) * 2 ^ power
             Else
-                sum = sum & " + " & Val(number(position)) * 2 ^ Val(power)
+                sum = sum & " + " & Val(number(position)) * 2 ^ power
             End If
 
         Next position
@@ -94,11 +94,11 @@ Public Class Solform
 
         For position = 0 To number.Length - 1
             power = number.Length - 1 - position
-            solbox.Items.Add("( " & number(position) & " x (8^" & power & ") ) " & "=" & " " & Val(number(position)) * 8 ^ Val(power))
+            solbox.Items.Add("( " & number(position) & " x (8^" & power & ") ) " & "=" & " " & Val(number(position)) * 8 ^ power)
             If sum = "" Then
-                sum = Val(number(position)) * 8 ^ Val(power)
+                sum = Val(number(position)) * 8 ^ power
             Else
-                sum = sum & " + " & Val(number(position)) * 8 ^ Val(power)
+                sum = sum & " + " & Val(number(position)) * 8 ^ power
             End If
 
         Next position
@@ -146,12 +146,12 @@ Public Class Solform
                     digitvalue = digit
             End Select
             power = number.Length - 1 - position
-            solbox.Items.Add("( " & digitvalue & " x (16^" & power & ") ) " & "=" & " " & Val(digitvalue) * 16 ^ Val(power))
+            solbox.Items.Add("( " & digitvalue & " x (16^" & power & ") ) " & "=" & " " & Val(digitvalue) * 16 ^ power)
 
             If sum = "" Then
-                sum = Val(digitvalue) * 16 ^ Val(power)
+                sum = Val(digitvalue) * 16 ^ power
             Else
-                sum = sum & " + " & Val(digitvalue) * 16 ^ Val(power)
+                sum = sum & " + " & Val(digitvalue) * 16 ^ power
             End If
 
         Next position
@@ -177,7 +177,7 @@ Public Class Solform
 
         ' For input 0 the loop never runs, and only the final " = 0" line is shown.
         While result <> 0
-            fraction = Val(result) Mod 2
+            fraction = result Mod 2
             solbox.Items.Add("(" & result & " / 2)" & " >> " & "    fraction = " & fraction)
 
             If fraction = 1 Then
@@ -211,7 +211,7 @@ Public Class Solform
         solbox.Items.Add("")
 
         While result <> 0
-            fraction = Val(result) Mod 8
+            fraction = result Mod 8
             solbox.Items.Add("(" & result & " / 8)" & " >> " & "    fraction = " & fraction)
 
             If fraction = 0 Then
@@ -239,19 +239,19 @@ Public Class Solform
         solbox.Items.Add("")
 
         While result <> 0
-            fraction = Val(result) Mod 16
+            fraction = result Mod 16
             ' Remainders 10-15 are shown as the letters A-F in the working.
-            If fraction = "10" Then
+            If fraction = 10 Then
                 hexdigit = "A"
-            ElseIf fraction = "11" Then
+            ElseIf fraction = 11 Then
                 hexdigit = "B"
-            ElseIf fraction = "12" Then
+            ElseIf fraction = 12 Then
                 hexdigit = "C"
-            ElseIf fraction = "13" Then
+            ElseIf fraction = 13 Then
                 hexdigit = "D"
-            ElseIf fraction = "14" Then
+            ElseIf fraction = 14 Then
                 hexdigit = "E"
-            ElseIf fraction = "15" Then
+            ElseIf fraction = 15 Then
                 hexdigit = "F"
             Else
                 hexdigit = fraction
