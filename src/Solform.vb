@@ -378,17 +378,14 @@ Public Class Solform
 
                 If choice2.Text = "Binary (2)" Then
 
-                    numbox.Text.ToUpper()
                     hextodec(numbox.Text)
                     dectobin(middle)
                 ElseIf choice2.Text = "Octal (8)" Then
 
-                    numbox.Text.ToUpper()
                     hextodec(numbox.Text)
                     dectooct(middle)
                 ElseIf choice2.Text = "Decimal (10)" Then
 
-                    numbox.Text.ToUpper()
                     hextodec(numbox.Text)
                 ElseIf choice2.Text = "Hexadecimal (16)" Then
                     middle = numbox.Text
