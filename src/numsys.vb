@@ -56,10 +56,9 @@ Public Class numsys
     ''' This fonction converts hexadecimal value to decimal
     ''' </summary>
     Public Sub hextodec()
-        Dim Hex As String = numbox.Text
         ' The "&H" prefix makes CLng read the text as hexadecimal. The result is written to
         ' equal1, and callers read it back from there.
-        equal1.Text = CStr(CLng("&H" & Hex))
+        equal1.Text = CStr(CLng("&H" & numbox.Text))
     End Sub
     ''' <summary>
     ''' This fontion converts decimal to binary value 
